@@ -22,6 +22,9 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
+            ' Under Mono, a web service call made on a thread that holds a
+            ' WindowsFormsSynchronizationContext waits for itself, so the forms install none.
+            Global.System.Windows.Forms.WindowsFormsSynchronizationContext.AutoInstall = False
             Me.MainForm = Global.WebServiceSample.MainFrm
         End Sub
     End Class
