@@ -6,9 +6,9 @@
 ''' SystemService200910 hands the 2009/10 contract on to it. The whole system lives in memory,
 ''' loaded by Load from the data file; what one call sets, the next call reads. An unknown zone,
 ''' source, group, collection, item, playlist, band or index is answered with a FaultException
-''' that names it.
+''' that names it (Mono's dispatcher passes a fault's reason on only with exception details).
 ''' </summary>
-<ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, UseSynchronizationContext:=False)>
+<ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, UseSynchronizationContext:=False, IncludeExceptionDetailInFaults:=True)>
 Public Class SystemService
     Implements ISystemSvc
 

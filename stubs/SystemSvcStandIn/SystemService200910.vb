@@ -5,7 +5,7 @@
 ''' The 2009/10 contract, handed on to the one SystemService: each request's records are read
 ''' into the 2009/07 records and each reply's back, through their shared wire form.
 ''' </summary>
-<ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, UseSynchronizationContext:=False)>
+<ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, UseSynchronizationContext:=False, IncludeExceptionDetailInFaults:=True)>
 Public Class SystemService200910
     Implements RenlaLia.ISystemSvc
 
