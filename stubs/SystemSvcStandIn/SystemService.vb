@@ -163,6 +163,13 @@ Public Class SystemService
         Return found
     End Function
 
+    ''' <summary>A copy of the record array with the edit applied.</summary>
+    Private Shared Function Edited(Of T)(ByVal records As T(), ByVal edit As Action(Of List(Of T))) As T()
+        Dim list = records.ToList()
+        edit(list)
+        Return list.ToArray()
+    End Function
+
     ''' <summary>Returns the index when it is one of count positions, else faults naming it.</summary>
     Private Shared Function CheckIndex(ByVal index As Integer, ByVal count As Integer, ByVal what As String) As Integer
         If index < 0 OrElse index >= count Then Throw New FaultException("Unknown " & what & " index " & index)
@@ -323,10 +330,8 @@ Public Class SystemService
 
     Private Sub EditSchedule(ByVal ZoneID As Integer, ByVal edit As Action(Of List(Of WakeupScheduleItem)))
         Dim zone = FindZone(ZoneID)
-        Dim list = zone.WakeupEventSchedule.ToList()
-        edit(list)
-        zone.WakeupEventSchedule = list.ToArray()
-        zone.WakeupScheduled = list.Count > 0
+        zone.WakeupEventSchedule = Edited(zone.WakeupEventSchedule, edit)
+        zone.WakeupScheduled = zone.WakeupEventSchedule.Length > 0
     End Sub
 #End Region
 
@@ -361,9 +366,7 @@ Public Class SystemService
 
     Private Sub EditGroup(ByVal ZoneGroupID As Integer, ByVal edit As Action(Of List(Of ZoneGroupItem)))
         Dim group = FindGroup(ZoneGroupID)
-        Dim list = group.ZoneGroupInfo.ToList()
-        edit(list)
-        group.ZoneGroupInfo = list.ToArray()
+        group.ZoneGroupInfo = Edited(group.ZoneGroupInfo, edit)
     End Sub
 
     Private Shared Function MemberIndex(ByVal list As List(Of ZoneGroupItem), ByVal ZoneGroupID As Integer, ByVal ZoneID As Integer) As Integer
