@@ -138,8 +138,9 @@ Public Class SystemService
     End Function
 
     Private Function FindGroup(ByVal ZoneGroupID As Integer) As ZoneInfo
-        If ZoneGroupID < FirstZoneGroupID OrElse Not zones.Exists(Function(z) z.ZoneID = ZoneGroupID) Then Throw New FaultException("Unknown zone group " & ZoneGroupID)
-        Return FindZone(ZoneGroupID)
+        Dim group = zones.Find(Function(z) z.ZoneID = ZoneGroupID AndAlso z.ZoneID >= FirstZoneGroupID)
+        If group Is Nothing Then Throw New FaultException("Unknown zone group " & ZoneGroupID)
+        Return group
     End Function
 
     Private Function FindSource(ByVal SourceID As Integer) As SourceInfo
