@@ -25,6 +25,7 @@ Public Class MainFrm
             If Not WebServicesAvailableAndLicenseValid() Then
                 MessageBox.Show("Cannot access web services or license has expired - Check debug messages for more information", "LanraLor Web Service Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Windows.Forms.Application.Exit()
+                Return
             End If
 
             'get zone info from the web service
@@ -46,9 +47,9 @@ Public Class MainFrm
             'get the system info for volume min, max and increment
             sysInfo = ws.GetSystemInfo
             If Not sysInfo Is Nothing Then
-                VolumeUD.Value = sysInfo.VolumeSettings.Minimum
                 VolumeUD.Minimum = sysInfo.VolumeSettings.Minimum
                 VolumeUD.Maximum = sysInfo.VolumeSettings.Maximum
+                VolumeUD.Value = sysInfo.VolumeSettings.Minimum
                 VolumeUD.Increment = sysInfo.VolumeSettings.Increment
             Else
                 Throw New Exception("Call to GetSystemInfo() failed")
